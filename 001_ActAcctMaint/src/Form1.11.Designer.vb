@@ -66,7 +66,7 @@ Partial Class Form1
     Friend WithEvents BUsecBtn As System.Windows.Forms.Button
     Friend WithEvents EBPPValBtn As System.Windows.Forms.Button
     Friend WithEvents CheckForUpdatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AutomaticUpdatesFromBRANELORServerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AutomaticUpdatesFromCTAServerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PreferencesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ChangeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

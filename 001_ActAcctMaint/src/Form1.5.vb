@@ -3,7 +3,9 @@ Imports System.Data.Odbc
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Public Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ReDim AcctArray(999, 5)
+        ReDim TaxArray(20, 3)
         'Set Current Date
         Dim [cdate] As DateTime = DateTime.Now
         ' The short date string depends on the current culture. CnvtDate receives it in that form.
@@ -28,8 +30,8 @@ Partial Public Class Form1
             AutoUpdateChk = "U"
             SaveChkState()
             ChkForUpdates()
-            AutomaticUpdatesFromBRANELORServerToolStripMenuItem.CheckState = CheckState.Checked
-        Else : AutomaticUpdatesFromBRANELORServerToolStripMenuItem.CheckState = CheckState.Unchecked
+            AutomaticUpdatesFromCTAServerToolStripMenuItem.CheckState = CheckState.Checked
+        Else : AutomaticUpdatesFromCTAServerToolStripMenuItem.CheckState = CheckState.Unchecked
         End If
         ' This is reached only from the Y branch. ChkForUpdates has returned by now, so the stored
         ' value goes back from U to Y.

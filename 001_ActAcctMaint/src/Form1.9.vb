@@ -16,7 +16,7 @@ Partial Public Class Form1
     ''' </summary>
     Sub ClearAllData()
         TelNbr.Text = Nothing
-        AcctNmbr.Text = Nothing
+        AcctNmbr.Clear()
         CustName.Text = Nothing
         CustStNo.Text = Nothing
         CustStNm.Text = Nothing

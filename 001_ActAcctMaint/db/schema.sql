@@ -1,0 +1,1 @@
+-- The AS/400 files the program reads and writes, one table a file.

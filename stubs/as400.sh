@@ -1,0 +1,29 @@
+#!/usr/bin/env bash
+# Stand-in for the AS/400 (a server that can't be had here): starts PostgreSQL on this machine,
+# registers Debian's PostgreSQL ODBC driver under the driver name the program asks for,
+# "iSeries Access ODBC Driver", creates the sign-on user and, when the database is new, loads
+# the files' schema from 001_ActAcctMaint/db. The program reaches it with PGHOST=localhost and
+# PGDATABASE=cam; the connection string's own keys (system, dbq, ...) are ignored by the driver.
+set -euo pipefail
+here=$(cd "$(dirname "$0")" && pwd)
+user=${CAM_USER:-CAMUSER}
+password=${CAM_PASSWORD:-cam400}
+version=$(ls /usr/lib/postgresql | sort -V | tail -n 1)
+
+pg_lsclusters -h | grep -q "^$version main" || pg_createcluster "$version" main
+pg_ctlcluster "$version" main start 2>/dev/null || pg_ctlcluster "$version" main status >/dev/null
+
+driver=$(find /usr/lib -name psqlodbcw.so | head -n 1)
+printf '[iSeries Access ODBC Driver]\nDescription=PostgreSQL ODBC driver standing in for the AS/400\nDriver=%s\n' "$driver" \
+  | odbcinst -i -d -r >/dev/null
+
+su postgres -c psql >/dev/null <<SQL
+SELECT 'CREATE ROLE "$user" LOGIN' WHERE NOT EXISTS (SELECT FROM pg_roles WHERE rolname = '$user')\gexec
+ALTER ROLE "$user" PASSWORD '$password';
+SQL
+if ! su postgres -c "psql -lqt" | cut -d '|' -f 1 | grep -qw cam; then
+  su postgres -c "createdb -O \"$user\" cam"
+  for f in "$here"/../001_ActAcctMaint/db/*.sql; do
+    PGPASSWORD=$password psql -q -v ON_ERROR_STOP=1 -h localhost -U "$user" -d cam -f "$f"
+  done
+fi
