@@ -20,14 +20,17 @@ Namespace Kjs.AppLife.Update.Controller
         Public Property UseHostAssemblyVersion As Boolean
         Public Property Version As Version
 
+        Private ReadOnly Host As Assembly
+
         Public Sub New(ByVal container As IContainer)
             container.Add(Me)
+            Host = Assembly.GetCallingAssembly()
         End Sub
 
         Public Sub UpdateInteractive()
             Dim running As Version = Version
             If UseHostAssemblyVersion OrElse running Is Nothing Then
-                running = Assembly.GetEntryAssembly().GetName().Version
+                running = Host.GetName().Version
             End If
             MessageBox.Show("You are running version " & running.ToString() & "." & vbCrLf & _
                             "No update service could be reached at " & UpdateLocation & ".", "Check for Updates")
