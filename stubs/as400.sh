@@ -11,7 +11,7 @@ password=${CAM_PASSWORD:-cam400}
 version=$(ls /usr/lib/postgresql | sort -V | tail -n 1)
 
 pg_lsclusters -h | grep -q "^$version main" || pg_createcluster "$version" main
-pg_ctlcluster "$version" main start 2>/dev/null || pg_ctlcluster "$version" main status >/dev/null
+pg_ctlcluster "$version" main start >/dev/null 2>&1 || pg_ctlcluster "$version" main status >/dev/null
 
 driver=$(find /usr/lib -name psqlodbcw.so | head -n 1)
 printf '[iSeries Access ODBC Driver]\nDescription=PostgreSQL ODBC driver standing in for the AS/400\nDriver=%s\n' "$driver" \
