@@ -66,4 +66,52 @@ Partial Public Class Form1
         PPayAmt.Text = PayHistDGV.CurrentRow.Cells("PAYAMNT1").Value
     End Sub
 
+    ''' <summary>
+    ''' A click on a code box shows its code table in the info panel; as SetCAMInfoPnlDisplay
+    ''' toggles, a click while the panel shows hides it.
+    ''' </summary>
+    Private Sub CodeBox_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CapitalCr.MouseClick, CrClass.MouseClick, BNSCode.MouseClick, LineStat.MouseClick, ServType.MouseClick, TaxDist.MouseClick
+        CAMInfoDGV.Rows.Clear()
+        If sender Is CapitalCr Then
+            LoadCapCredData()
+        ElseIf sender Is CrClass Then
+            LoadCreditClassData()
+        ElseIf sender Is BNSCode Then
+            LoadBNSCodeData()
+        ElseIf sender Is LineStat Then
+            LoadLineStatData()
+        ElseIf sender Is ServType Then
+            LoadServTypeData()
+        Else
+            LoadTaxDistData()
+        End If
+        SetCAMInfoPnlDisplay()
+    End Sub
+
+    ''' <summary>
+    ''' Show on the EBPP panel reveals the e-bill password; ClearAllData masks it again.
+    ''' </summary>
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        EBPPPasswd.UseSystemPasswordChar = False
+    End Sub
+
+    Private Sub CurrentServicesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurrentServicesToolStripMenuItem.Click
+        LoadExcelData(CustServDGV)
+    End Sub
+
+    ''' <summary>
+    ''' A double-click on a street name opens WebData on a Google Maps search for the address of
+    ''' that box's group.
+    ''' </summary>
+    Private Sub StreetName_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CustStNm.DoubleClick, ServStNm.DoubleClick
+        Dim Address() As TextBox
+        If sender Is CustStNm Then
+            Address = {CustStNo, CustStNm, CustCity, CustSt, CustZip}
+        Else
+            Address = {ServStNo, ServStNm, ServCity, ServStat, ServZip}
+        End If
+        WebInfo = "https://maps.google.com/maps?q=" & Uri.EscapeDataString(String.Join(" ", Address.Select(Function(a) a.Text.Trim)))
+        WebData.Show()
+    End Sub
+
 End Class

@@ -110,4 +110,97 @@ Public Class AccountActionTests
                 End Using
             End Sub)
     End Sub
+
+    Private Shared Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
+        control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
+    <Fact>
+    Public Sub CodeBoxesShowTheirTableAndASecondClickHidesIt()
+        Accounts.Load()
+        Run(Sub()
+                Using ui As New Dialogs
+                    Dim main As Form1 = LoadedMaster(ui)
+                    Dim tables = {(main.CapitalCr, "Capital Credit Member=Smith John"), (main.CrClass, "A1=Good credit"),
+                                  (main.BNSCode, "B01=Business"), (main.LineStat, "R1=Regular"),
+                                  (main.ServType, "RES=Residential"), (main.TaxDist, "T001=Springfield")}
+                    For Each table In tables
+                        Raise(table.Item1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                        Assert.True(main.CAMInfoPnl.Visible)
+                        Assert.Equal(table.Item2, CStr(main.CAMInfoDGV.Rows(0).Cells(0).Value) & "=" & CStr(main.CAMInfoDGV.Rows(0).Cells(1).Value))
+                        Raise(table.Item1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                        Assert.False(main.CAMInfoPnl.Visible)
+                    Next
+                    ' Capital Credit shows the member record of the account's CCNBR.
+                    Raise(main.CapitalCr, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+                    Assert.Equal({"Capital Credit Member", "Member Code", "Effective Date", "Refund Date", "Social Security - 1",
+                                  "Social Security - 2", "CO-OP Code", "Member Fee", "Disconnect Date"}, SearchTests.Column(main.CAMInfoDGV, 0))
+                    Assert.Equal("03/01/2010", main.CAMInfoDGV.Rows(2).Cells(1).Value)
+                    main.Close()
+                End Using
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EbppShowRevealsThePasswordAndANewSearchMasksIt()
+        Accounts.Load()
+        Run(Sub()
+                Using ui As New Dialogs
+                    Dim main As Form1 = LoadedMaster(ui)
+                    DisplayTests.ShowTabOf(main, main.EBPPPanel)
+                    main.EBPPValBtn.PerformClick()
+                    Assert.True(main.EBPPPasswd.UseSystemPasswordChar)
+                    main.Button7.PerformClick()
+                    Assert.False(main.EBPPPasswd.UseSystemPasswordChar)
+                    SearchTests.Search(main, main.AcctNmbr, Master)
+                    Assert.True(main.EBPPPasswd.UseSystemPasswordChar)
+                    main.Close()
+                End Using
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExportWritesTheCurrentServicesAndAnEmptyGridNothing()
+        Accounts.Load()
+        Run(Sub()
+                Using ui As New Dialogs
+                    Dim main As Form1 = LoadedMaster(ui)
+                    ui.Answer("InputBox", Sub(f) Dialogs.Reply(f, "Y"))
+                    main.CurrentServicesToolStripMenuItem.PerformClick()
+                    Dim message As String = ui.Messages.Single()
+                    Assert.StartsWith("Data has been exported to an Excel File Succesfully in '", message)
+                    Dim file As String = message.Split("'"c)(1)
+                    Assert.Equal({"Service Name" & vbTab & "Service Type" & vbTab & "Service Description" & vbTab & "Master Account" & vbTab & "Bill On Account" & vbTab & "Telephone Number",
+                                  "Smith John" & vbTab & "RES" & vbTab & "Residential" & vbTab & Master & vbTab & " " & vbTab & "555-123-4567",
+                                  "Smith Farm" & vbTab & "FRM" & vbTab & "Farm line" & vbTab & " " & vbTab & BillOn & vbTab & "555-765-4321"},
+                                 IO.File.ReadAllLines(file))
+                    IO.File.Delete(file)
+                    main.NewToolStripMenuItem.PerformClick()
+                    main.CurrentServicesToolStripMenuItem.PerformClick()
+                    Assert.Single(ui.Messages)
+                    Assert.Empty(IO.Directory.GetFiles(".", "*File_Exported_*"))
+                    Assert.Empty(ui.Unanswered)
+                    main.Close()
+                End Using
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickOnAStreetNameOpensWebDataOnThatAddress()
+        Accounts.Load()
+        Run(Sub()
+                Using ui As New Dialogs
+                    Dim main As Form1 = LoadedMaster(ui)
+                    Raise(main.ServStNm, "OnDoubleClick", EventArgs.Empty)
+                    Assert.Equal("https://maps.google.com/maps?q=12%20Main%20St%20Springfield%20IL%2062701", Form1.WebInfo)
+                    Dim web As WebData = Application.OpenForms.OfType(Of WebData)().Single()
+                    Assert.True(web.Visible)
+                    web.Close()
+                    Raise(main.CustStNm, "OnDoubleClick", EventArgs.Empty)
+                    Assert.Equal("https://maps.google.com/maps?q=40%20Oak%20Ave%20Springfield%20IL%2062701", Form1.WebInfo)
+                    Assert.Single(Application.OpenForms.OfType(Of WebData)())
+                    main.Close()
+                End Using
+            End Sub)
+    End Sub
 End Class

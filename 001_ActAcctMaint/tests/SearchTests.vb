@@ -13,7 +13,7 @@ Public Class SearchTests
     End Sub
 
     Public Shared Function Column(ByVal grid As DataGridView, ByVal index As Integer) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
     End Function
 
     <Fact>

@@ -147,7 +147,8 @@ Public Class Dialogs
             If Not f.Modal OrElse Not f.Visible OrElse Not Answering.Add(f) Then Continue For
             AddHandler f.VisibleChanged, AddressOf Hidden
             Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-            Dim name As String = If(f.GetType().Assembly Is GetType(Microsoft.VisualBasic.Interaction).Assembly, "InputBox", f.Name)
+            ' Visual Basic's input box is a plain Form.
+            Dim name As String = If(f.GetType() Is GetType(Form), "InputBox", f.Name)
             If text IsNot Nothing Then
                 Messages.Add(CStr(text.GetValue(f)))
                 f.Close()
