@@ -8,4 +8,4 @@ for project in 001_ActAcctMaint/tests/ActAcctMaint.Tests.vbproj; do
   dotnet build -nologo -v q "$project" >&2
   dlls+=("$(dirname "$project")/bin/Debug/net48/$(basename "${project%.*}").dll")
 done
-MONO_IOMAP=all mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" "${dlls[@]}" -noshadow 2>&1 | grep -v "gdip_bitmap_ensure_surface\|^$"
+mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" "${dlls[@]}" -noshadow 2>&1 | grep -v "gdip_bitmap_ensure_surface\|^$"
