@@ -16,92 +16,80 @@ Public Class DisplayTests
     <Fact>
     Public Sub EveryTabIsFilled()
         Accounts.Load()
-        Run(Sub()
-                Using ui As New Dialogs
-                    Dim main As Form1 = SignedOn(ui)
-                    SearchTests.Search(main, main.AcctNmbr, Master)
-                    ' Customer master, billing address and tax descriptions.
-                    Assert.Equal("Oak Ave", main.CustStNm.Text)
-                    Assert.Equal("Main St", main.ServStNm.Text)
-                    Assert.Equal({"State tax", "City tax"}, {main.TaxDesc1.Text, main.TaxDesc2.Text})
-                    ' General information and deposit.
-                    Assert.Equal("03/01/2010", main.OrigSvcDate.Text)
-                    Assert.Equal("01/15/2020", main.DepRecDate.Text)
-                    Assert.Equal("100.00", main.DepRecAmt.Text)
-                    Assert.Equal("123456789", main.CapitalCr.Text)
-                    ' Credit class and the draft and part pay marks.
-                    Assert.Equal({"A1", "N", "Y", "Y"}, {main.CrClass.Text, main.CCDraft.Text, main.BnkDrft.Text, main.PPayInd.Text})
-                    ' Current bill: 120.00 charged, 50.00 paid.
-                    Assert.Equal("11/01/2026", main.BillDate.Text)
-                    Assert.Equal("70.00", main.CurAmtDue.Text)
-                    Assert.Equal("cr", main.Label102.Text)
-                    Assert.Equal("FINAL NOTICE", main.TreatHdr1.Text)
-                    ' Bill and payment history, newest first: the payment after the cutoff, the
-                    ' bill, its cutoff and the payment of the cycle.
-                    Assert.Equal({" ", "Bill", "CutOff", " "}, SearchTests.Column(main.PayHistDGV, 0))
-                    Assert.Equal({"2026/11/05", "2026/11/01", "2026/10/25", "2026/10/10"}, SearchTests.Column(main.PayHistDGV, 4))
-                    Assert.Equal("9:30 AM", main.PayHistDGV.Rows(3).Cells(5).Value)
-                    Assert.Equal("Payment", main.PayHistDGV.Rows(3).Cells(1).Value)
-                    ' OC&C history with its taxes (6% and 2.5%) and subtotal rows.
-                    Dim occ = main.OCCHistDGV.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value).Trim() & "=" & CDbl(r.Cells(4).Value)).ToArray()
-                    Assert.Equal({"Jack install=43.4", "Service call=10.6", "Total Billed on :=54",
-                                  "Pending OC&C Billing on the next bill ***=0", "Move line=20", "Total Pending OC&C Billing as of :=20"}, occ)
-                    ' Employment, current services with the bill-on account, remarks, EBPP, USECs.
-                    Assert.Equal("Acme Mill", main.Employer.Text)
-                    Assert.Equal({Master, " "}, SearchTests.Column(main.CustServDGV, 3))
-                    Assert.Equal({" ", BillOn}, SearchTests.Column(main.CustServDGV, 4))
-                    Assert.Equal({"Residential", "Farm line"}, SearchTests.Column(main.CustServDGV, 2))
-                    Assert.Equal({"Called about bill"}, SearchTests.Column(main.MRepRmkDGV, 3))
-                    Assert.Equal("secret7", main.EBPPPasswd.Text)
-                    Assert.Equal("1FR", SearchTests.Column(main.MUsecDGV, 0).Single().Trim())
-                    Assert.Equal({"One party line"}, SearchTests.Column(main.MUsecDGV, 2))
-                    Assert.Empty(ui.Messages)
-                    main.Close()
-                End Using
-            End Sub)
+        RunSignedOn(Sub(main, ui)
+                        SearchTests.Search(main, main.AcctNmbr, Master)
+                        ' Customer master, billing address and tax descriptions.
+                        Assert.Equal("Oak Ave", main.CustStNm.Text)
+                        Assert.Equal("Main St", main.ServStNm.Text)
+                        Assert.Equal({"State tax", "City tax"}, {main.TaxDesc1.Text, main.TaxDesc2.Text})
+                        ' General information and deposit.
+                        Assert.Equal("03/01/2010", main.OrigSvcDate.Text)
+                        Assert.Equal("01/15/2020", main.DepRecDate.Text)
+                        Assert.Equal("100.00", main.DepRecAmt.Text)
+                        Assert.Equal("123456789", main.CapitalCr.Text)
+                        ' Credit class and the draft and part pay marks.
+                        Assert.Equal({"A1", "N", "Y", "Y"}, {main.CrClass.Text, main.CCDraft.Text, main.BnkDrft.Text, main.PPayInd.Text})
+                        ' Current bill: 120.00 charged, 50.00 paid.
+                        Assert.Equal("11/01/2026", main.BillDate.Text)
+                        Assert.Equal("70.00", main.CurAmtDue.Text)
+                        Assert.Equal("cr", main.Label102.Text)
+                        Assert.Equal("FINAL NOTICE", main.TreatHdr1.Text)
+                        ' Bill and payment history, newest first: the payment after the cutoff, the
+                        ' bill, its cutoff and the payment of the cycle.
+                        Assert.Equal({" ", "Bill", "CutOff", " "}, SearchTests.Column(main.PayHistDGV, 0))
+                        Assert.Equal({"2026/11/05", "2026/11/01", "2026/10/25", "2026/10/10"}, SearchTests.Column(main.PayHistDGV, 4))
+                        Assert.Equal("9:30 AM", main.PayHistDGV.Rows(3).Cells(5).Value)
+                        Assert.Equal("Payment", main.PayHistDGV.Rows(3).Cells(1).Value)
+                        ' OC&C history with its taxes (6% and 2.5%) and subtotal rows.
+                        Dim occ = main.OCCHistDGV.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value).Trim() & "=" & CDbl(r.Cells(4).Value)).ToArray()
+                        Assert.Equal({"Jack install=43.4", "Service call=10.6", "Total Billed on :=54",
+                                      "Pending OC&C Billing on the next bill ***=0", "Move line=20", "Total Pending OC&C Billing as of :=20"}, occ)
+                        ' Employment, current services with the bill-on account, remarks, EBPP, USECs.
+                        Assert.Equal("Acme Mill", main.Employer.Text)
+                        Assert.Equal({Master, " "}, SearchTests.Column(main.CustServDGV, 3))
+                        Assert.Equal({" ", BillOn}, SearchTests.Column(main.CustServDGV, 4))
+                        Assert.Equal({"Residential", "Farm line"}, SearchTests.Column(main.CustServDGV, 2))
+                        Assert.Equal({"Called about bill"}, SearchTests.Column(main.MRepRmkDGV, 3))
+                        Assert.Equal("secret7", main.EBPPPasswd.Text)
+                        Assert.Equal("1FR", SearchTests.Column(main.MUsecDGV, 0).Single().Trim())
+                        Assert.Equal({"One party line"}, SearchTests.Column(main.MUsecDGV, 2))
+                        Assert.Empty(ui.Messages)
+                    End Sub)
     End Sub
 
     <Fact>
     Public Sub AnAccountWithNoUsecsSaysSo()
         Accounts.Load()
-        Run(Sub()
-                Using ui As New Dialogs
-                    Dim main As Form1 = SignedOn(ui)
-                    SearchTests.Search(main, main.AcctNmbr, Other)
-                    Assert.Equal("Smithers Ann", main.CustName.Text)
-                    Assert.Equal({"No Usecs were found on this account"}, SearchTests.Column(main.MUsecDGV, 0))
-                    main.Close()
-                End Using
-            End Sub)
+        RunSignedOn(Sub(main, ui)
+                        SearchTests.Search(main, main.AcctNmbr, Other)
+                        Assert.Equal("Smithers Ann", main.CustName.Text)
+                        Assert.Equal({"No Usecs were found on this account"}, SearchTests.Column(main.MUsecDGV, 0))
+                    End Sub)
     End Sub
 
     <Fact>
     Public Sub PanelButtonsSwitchPanelsAndOccDescriptionsLoad()
         Accounts.Load()
-        Run(Sub()
-                Using ui As New Dialogs
-                    Dim main As Form1 = SignedOn(ui)
-                    SearchTests.Search(main, main.AcctNmbr, Master)
-                    Dim groups = {
-                        ({main.MUsecsBtn, main.HistPartPayBtn, main.CurChrgsBtn, main.HoldRelBtn, main.DraftsBtn},
-                         New Control() {main.MUsecPnl, main.MBillPayPnl, main.MCurChgsPnl, main.MHoldRelPnl, main.MDraftPnl}),
-                        ({main.DirBtn, main.EmpBtn, main.LocBtn, main.EBPPValBtn},
-                         New Control() {main.DirPanel, main.EmpPanel, main.LocPanel, main.EBPPPanel}),
-                        ({main.MRmksBtn, main.BRmksBtn}, New Control() {main.MRmkPnl, main.BRmkPnl}),
-                        ({main.OCCHistBtn, main.OCCDescBtn}, New Control() {main.OCCHistPnl, main.OCCDescPnl})}
-                    For Each group In groups
-                        Dim buttons As Button() = group.Item1
-                        Dim panels As Control() = group.Item2
-                        ShowTabOf(main, panels(0))
-                        For i As Integer = 0 To buttons.Length - 1
-                            buttons(i).PerformClick()
-                            Assert.Equal(panels.Select(Function(p, j) j = i), panels.Select(Function(p) p.Visible))
+        RunSignedOn(Sub(main, ui)
+                        SearchTests.Search(main, main.AcctNmbr, Master)
+                        Dim groups = {
+                            ({main.MUsecsBtn, main.HistPartPayBtn, main.CurChrgsBtn, main.HoldRelBtn, main.DraftsBtn},
+                             New Control() {main.MUsecPnl, main.MBillPayPnl, main.MCurChgsPnl, main.MHoldRelPnl, main.MDraftPnl}),
+                            ({main.DirBtn, main.EmpBtn, main.LocBtn, main.EBPPValBtn},
+                             New Control() {main.DirPanel, main.EmpPanel, main.LocPanel, main.EBPPPanel}),
+                            ({main.MRmksBtn, main.BRmksBtn}, New Control() {main.MRmkPnl, main.BRmkPnl}),
+                            ({main.OCCHistBtn, main.OCCDescBtn}, New Control() {main.OCCHistPnl, main.OCCDescPnl})}
+                        For Each group In groups
+                            Dim buttons As Button() = group.Item1
+                            Dim panels As Control() = group.Item2
+                            ShowTabOf(main, panels(0))
+                            For i As Integer = 0 To buttons.Length - 1
+                                buttons(i).PerformClick()
+                                Assert.Equal(panels.Select(Function(p, j) j = i), panels.Select(Function(p) p.Visible))
+                            Next
                         Next
-                    Next
-                    ' The first record of SOMPFM09 is passed over, as are records with no G/L account.
-                    Assert.Equal({"JKI"}, SearchTests.Column(main.OCCDescDGV, 0))
-                    main.Close()
-                End Using
-            End Sub)
+                        ' The first record of SOMPFM09 is passed over, as are records with no G/L account.
+                        Assert.Equal({"JKI"}, SearchTests.Column(main.OCCDescDGV, 0))
+                    End Sub)
     End Sub
 End Class

@@ -102,54 +102,47 @@ Public Class StartTests
 
     <Fact>
     Public Sub ToolsChangeWritesChangedFieldsAndViewIsReadOnly()
-        Run(Sub()
-                Using ui As New Dialogs
-                    Dim main As Form1 = SignedOn(ui)
-                    ui.Answer("UserPrefs", Sub(f)
-                                               Dim prefs As UserPrefs = CType(f, UserPrefs)
-                                               Assert.True(prefs.UpdateXML.Visible)
-                                               prefs.CompName.Text = "Valley Telephone"
-                                               prefs.CompEmailVal.Text = prefs.CompEmailEntry.Text
-                                               prefs.UpdateXML.PerformClick()
-                                           End Sub)
-                    main.ChangeToolStripMenuItem.PerformClick()
-                    Assert.Equal("Valley Telephone", Parm(3))
-                    Assert.Equal("S1", Parm(0))
-                    Dim before As String = File.ReadAllText("Company-Parms.xml")
-                    ui.Answer("UserPrefs", Sub(f)
-                                               Dim prefs As UserPrefs = CType(f, UserPrefs)
-                                               Assert.Equal("Valley Telephone", prefs.CompName.Text)
-                                               Assert.True(prefs.CompName.ReadOnly)
-                                               Assert.False(prefs.SavePrefs.Visible Or prefs.UpdateXML.Visible)
-                                               prefs.ExitView.PerformClick()
-                                           End Sub)
-                    main.ViewToolStripMenuItem.PerformClick()
-                    Assert.Equal(before, File.ReadAllText("Company-Parms.xml"))
-                    Assert.Empty(ui.Unanswered)
-                    main.Close()
-                End Using
-            End Sub)
+        RunSignedOn(Sub(main, ui)
+                        ui.Answer("UserPrefs", Sub(f)
+                                                   Dim prefs As UserPrefs = CType(f, UserPrefs)
+                                                   Assert.True(prefs.UpdateXML.Visible)
+                                                   prefs.CompName.Text = "Valley Telephone"
+                                                   prefs.CompEmailVal.Text = prefs.CompEmailEntry.Text
+                                                   prefs.UpdateXML.PerformClick()
+                                               End Sub)
+                        main.ChangeToolStripMenuItem.PerformClick()
+                        Assert.Equal("Valley Telephone", Parm(3))
+                        Assert.Equal("S1", Parm(0))
+                        Dim before As String = File.ReadAllText("Company-Parms.xml")
+                        ui.Answer("UserPrefs", Sub(f)
+                                                   Dim prefs As UserPrefs = CType(f, UserPrefs)
+                                                   Assert.Equal("Valley Telephone", prefs.CompName.Text)
+                                                   Assert.True(prefs.CompName.ReadOnly)
+                                                   Assert.False(prefs.SavePrefs.Visible Or prefs.UpdateXML.Visible)
+                                                   prefs.ExitView.PerformClick()
+                                               End Sub)
+                        main.ViewToolStripMenuItem.PerformClick()
+                        Assert.Equal(before, File.ReadAllText("Company-Parms.xml"))
+                        Assert.Empty(ui.Unanswered)
+                    End Sub)
     End Sub
 
     <Fact>
     Public Sub HelpShowsAboutAndChecksForUpdatesAndFileExitCloses()
-        Run(Sub()
-                Using ui As New Dialogs
-                    Dim main As Form1 = SignedOn(ui)
-                    Assert.Equal(CheckState.Unchecked, main.AutomaticUpdatesFromCTAServerToolStripMenuItem.CheckState)
-                    Dim version As String = Nothing
-                    ui.Answer("AboutCAM", Sub(f)
-                                              version = CType(f, AboutCAM).VerNbr.Text
-                                              CType(f, AboutCAM).Button1.PerformClick()
-                                          End Sub)
-                    main.AboutToolStripMenuItem1.PerformClick()
-                    Assert.Equal("Version: 1.0.0.0", version)
-                    main.CheckForUpdatesToolStripMenuItem.PerformClick()
-                    Assert.Equal("You are running version 1.0.0.0." & vbCrLf & "No update service could be reached at http://updates.example/downloads/Programs/CAM/Updates.", ui.Messages.Single())
-                    main.ExitToolStripMenuItem1.PerformClick()
-                    Assert.True(main.IsDisposed)
-                End Using
-            End Sub)
+        RunSignedOn(Sub(main, ui)
+                        Assert.Equal(CheckState.Unchecked, main.AutomaticUpdatesFromCTAServerToolStripMenuItem.CheckState)
+                        Dim version As String = Nothing
+                        ui.Answer("AboutCAM", Sub(f)
+                                                  version = CType(f, AboutCAM).VerNbr.Text
+                                                  CType(f, AboutCAM).Button1.PerformClick()
+                                              End Sub)
+                        main.AboutToolStripMenuItem1.PerformClick()
+                        Assert.Equal("Version: 1.0.0.0", version)
+                        main.CheckForUpdatesToolStripMenuItem.PerformClick()
+                        Assert.Equal("You are running version 1.0.0.0." & vbCrLf & "No update service could be reached at http://updates.example/downloads/Programs/CAM/Updates.", ui.Messages.Single())
+                        main.ExitToolStripMenuItem1.PerformClick()
+                        Assert.True(main.IsDisposed)
+                    End Sub)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -70,6 +70,19 @@ Public Module Ui
         Return Start(dialogs)
     End Function
 
+    ''' <summary>
+    ''' Runs body on a UI thread of its own with the main window signed on, then closes it.
+    ''' </summary>
+    Public Sub RunSignedOn(ByVal body As Action(Of Form1, Dialogs))
+        Run(Sub()
+                Using ui As New Dialogs
+                    Dim main As Form1 = SignedOn(ui)
+                    body(main, ui)
+                    If Not main.IsDisposed Then main.Close()
+                End Using
+            End Sub)
+    End Sub
+
     Public Function Start(ByVal dialogs As Dialogs) As Form1
         dialogs.Answer("Signon", Sub(f) LogOn(f, User, Password))
         Dim main As New Form1
