@@ -1,16 +1,8 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' What a user does on a loaded account: remarks, the Bill-On tab, File > New, the payment
 ''' history, the code lookups, EBPP, the export and the street-name double-click.
 ''' </summary>
 Public Class AccountActionTests
-
-    Private Shared Sub DoubleClick(ByVal grid As DataGridView, ByVal row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(0)
-        grid.GetType().GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).
-            Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
-    End Sub
 
     Private Shared Sub AddRemark(ByVal ui As Dialogs, ByVal text As String, ByVal type As String, ByVal add As Boolean)
         ui.Answer("AddRemarks", Sub(f)
@@ -91,10 +83,6 @@ Public Class AccountActionTests
                         Assert.Equal("2026/10/10", Form1.SelBillDate)
                         Assert.Equal(" ", Form1.SelTransAct)
                     End Sub)
-    End Sub
-
-    Private Shared Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
-        control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
     End Sub
 
     <Fact>

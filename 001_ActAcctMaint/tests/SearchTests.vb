@@ -77,9 +77,7 @@ Public Class SearchTests
                         Assert.Equal({BillOn, Master, Other}, Column(grid, 3))
                         Assert.Equal({" ", "      Y      ", "      Y      "}, Column(grid, 4))
                         Assert.Equal({"555-765-4321", "555-123-4567", "            "}, Column(grid, 5))
-                        grid.CurrentCell = grid.Rows(0).Cells(0)
-                        grid.GetType().GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                            Invoke(grid, {New DataGridViewCellEventArgs(0, 0)})
+                        DoubleClick(grid, 0)
                         Assert.Equal(Master, main.AcctNmbr.Text)
                         Assert.Equal("Smith John", main.CustName.Text)
                         Assert.True(main.CustServDGV.Visible)

@@ -91,6 +91,18 @@ Public Module Ui
         Return main
     End Function
 
+    ''' <summary>
+    ''' Raises a control's event as Windows Forms does for the user's action, through its On method.
+    ''' </summary>
+    Public Sub Raise(ByVal control As Control, ByVal method As String, ByVal e As EventArgs)
+        control.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
+    Public Sub DoubleClick(ByVal grid As DataGridView, ByVal row As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(0)
+        Raise(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, row))
+    End Sub
+
     Public Function Connect() As OdbcConnection
         Dim conn As New OdbcConnection("Driver={iSeries Access ODBC Driver};uid=" & User & ";pwd=" & Password)
         conn.Open()
