@@ -123,6 +123,7 @@ Partial Public Class Form1
             Signon.TodaysDate.Text = CurDate
             Signon.ShowDialog()
         End While
+        Signon.Dispose()
     End Sub
     Public Sub TelNbrLookup()
         '.................................................................

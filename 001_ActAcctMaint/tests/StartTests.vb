@@ -70,7 +70,9 @@ Public Class StartTests
         Run(Sub()
                 Using ui As New Dialogs
                     WriteParms()
+                    Dim dialog As Form = Nothing
                     ui.Answer("Signon", Sub(f)
+                                            dialog = f
                                             LogOn(f, "", Password)
                                             LogOn(f, User, "")
                                             LogOn(f, User, Password)
@@ -81,6 +83,7 @@ Public Class StartTests
                                   "AS400 Password can not be Blank. Please enter a valid Password."}, ui.Messages)
                     Assert.Equal(User, Signon.AS400UsrId)
                     Assert.True(main.Visible)
+                    Assert.True(dialog.IsDisposed)
                     main.Close()
                 End Using
             End Sub)
