@@ -56,7 +56,7 @@ Partial Public Class Form1
                 ServStNm.Text = Objrdr("SERVSTNM")
                 LocCommNm.Text = Objrdr("COMMNAME")
                 LocAptNbr.Text = Objrdr("APTNMBR")
-                LocAptNbr.Text = Objrdr("COMPLEX")
+                LocAptNm.Text = Objrdr("COMPLEX")
                 CustTax1.Text = Objrdr("TAXIND1")
                 CustTax2.Text = Objrdr("TAXIND2")
                 CustTax3.Text = Objrdr("TAXIND3")
@@ -72,7 +72,7 @@ Partial Public Class Form1
                 BLocStNm.Text = Objrdr("SERVSTNM")
                 BLocCommNm.Text = Objrdr("COMMNAME")
                 BLocAptNbr.Text = Objrdr("APTNMBR")
-                BLocAptNbr.Text = Objrdr("COMPLEX")
+                BLocAptNm.Text = Objrdr("COMPLEX")
 
             End If
         Else
@@ -108,7 +108,7 @@ Partial Public Class Form1
         Dim ObjCmd As OdbcCommand = New OdbcCommand(QryStr3, ObjDbConn)
         Dim ObjCmd1 As OdbcCommand = New OdbcCommand(QryStr4, ObjDbConn)
         Dim Objrdr As OdbcDataReader = ObjCmd.ExecuteReader()
-        Dim Objrdr1 As OdbcDataReader = ObjCmd1.ExecuteReader()
+        Dim Objrdr1 As OdbcDataReader
         x = 1
 
         Do While Objrdr.Read()
@@ -116,12 +116,10 @@ Partial Public Class Form1
             TaxRef = Objrdr("TAXREFER")
             TaxType = Objrdr("TAXTYPE")
 
-            If Objrdr1.Read Then
-                ' Objrdr1 is only ever read forward and never rewound, so a description is found
-                ' only when its TAXTYPE row comes at or after the previous match in CBGPFM113.
-                Do Until TaxType = Objrdr1("TAXTYPE")
-                    Objrdr1.Read()
-                Loop
+            ' CBGPFM113 is read from its first row for each tax type, up to the row of that type.
+            Objrdr1 = ObjCmd1.ExecuteReader()
+            Do While Objrdr1.Read
+                If TaxType <> Objrdr1("TAXTYPE") Then Continue Do
                 ' x counts only CBGPFM112 rows that reached a description, so only the first five
                 ' matches are shown and any later ones are read but not displayed.
                 If x = 1 Then
@@ -140,8 +138,11 @@ Partial Public Class Form1
                     TaxDesc5.Text = Objrdr1("TAXDESCR")
                 End If
                 x = x + 1
-            End If
+                Exit Do
+            Loop
+            Objrdr1.Close()
         Loop
+        ObjDbConn.Close()
 
     End Sub
 
@@ -393,16 +394,16 @@ CalBil:
         Else
             FmtDate1(BillDate1)
             If AcctType = "M" Then
-                ' Once a pending header has been added, the closing row is labelled as pending,
-                ' dated OCCPendDate and shows TotBilled instead of OCCGrandTot.
+                ' Once a pending header has been added, the closing row is labelled as pending
+                ' and dated OCCPendDate.
                 If PendBilIndc = 1 Then
-                    OCCHistDGV.Rows.Add("  Total Pending OC&C Billing as of :", OCCPendDate, " ", " ", TotBilled)
+                    OCCHistDGV.Rows.Add("  Total Pending OC&C Billing as of :", OCCPendDate, " ", " ", OCCGrandTot)
                 Else
                     OCCHistDGV.Rows.Add("            Total Billed on : ", BillDate1, " ", " ", OCCGrandTot)
                 End If
             Else
                 If PendBilIndc = 1 Then
-                    BOCCHistDGV.Rows.Add("  Total Pending OC&C Billing as of    : ", OCCPendDate, " ", " ", TotBilled)
+                    BOCCHistDGV.Rows.Add("  Total Pending OC&C Billing as of    : ", OCCPendDate, " ", " ", OCCGrandTot)
                 Else
                     BOCCHistDGV.Rows.Add("            Total Billed on : ", BillDate1, " ", " ", OCCGrandTot)
                 End If

@@ -248,6 +248,7 @@ Partial Public Class Form1
             ' ********* Subroutine Added   **********************
             If FirstPass = 0 Then
                 LoadPayAfterBillDate()
+                HistPayAmt = 0
                 FirstPass = 1
             End If
             ' *********************************************************
@@ -465,8 +466,8 @@ Partial Public Class Form1
                 NTempDa = NTempDa + 1
             End If
         ElseIf NTempMo = 2 Then
-            ' February always rolls over after day 28.
-            If NTempDa = 28 Then
+            ' February rolls over after day 28, or day 29 in a leap year.
+            If NTempDa = If(Date.IsLeapYear(NTempYr), 29, 28) Then
                 NTempDa = 1
                 NTempMo += 1
             Else

@@ -55,8 +55,7 @@ Partial Public Class Form1
         Var8 = AcctArray(1, 1)
         QryStr = "Select * from SOMPFLM021 where ACCOUNT_NUMBER = ? AND ACCTSTAT = '" & Var2 & "'"
         Dim MyCommand As OdbcCommand = New OdbcCommand(QryStr, MyConn)
-        MyCommand.Parameters.Add(New OdbcParameter("ACCOUNT_NUMBER", Var8))
-        Dim MyReader As OdbcDataReader = MyCommand.ExecuteReader()       ' changed from  LoadCustServDGV
+        Dim MyReader As OdbcDataReader
         Var2 = "AA"
         ArrayCntr = x
 
@@ -64,6 +63,7 @@ Partial Public Class Form1
 
             Var8 = AcctArray(i, 1)
             MyCommand.Parameters.Add(New OdbcParameter("ACCOUNT_NUMBER", Var8))
+            MyReader = MyCommand.ExecuteReader()       ' changed from  LoadCustServDGV
 
             If MyReader.Read Then
                 x += 1                                                   ' went to Array(x,1)not 0 was 0 used as half of pair
@@ -85,6 +85,7 @@ Partial Public Class Form1
             End If
 
             MyCommand.Parameters.Clear()
+            MyReader.Close()
         Next
         MyConn.Close()
 
@@ -247,7 +248,7 @@ Partial Public Class Form1
 
         If MyReader.Read Then
 
-            Do While MyReader.Read
+            Do
                 Var9 = MyReader.Item("GL_ACCOUNT").ToString                          '02-07-2013
                 Var9 = Var9.TrimEnd
                 If Var9 = Nothing Then
@@ -256,7 +257,7 @@ Partial Public Class Form1
                     Me.OCCDescDGV.Rows.Add(MyReader.Item("OCC_TYPE"), MyReader.Item("GL_ACCOUNT"), MyReader.Item("NOMEN"))
                 End If
 
-            Loop
+            Loop While MyReader.Read
         End If
         MyConn.Close()
 

@@ -63,16 +63,19 @@ Public Module Accounts
                "CASHTIME", "1415", "CASHUSER", "TELLER2", "COLLTYPE", "C", "PMTTYPE", 1)
         Insert("CBGPFM99", "LOC_CODE", "T001", "LOCDESC", "Springfield", "TAXRATE1", 6, "TAXRATE2", 2.5)
         Insert("CBGPFM112", "TAXREFER", 1, "TAXTYPE", 1)
+        Insert("CBGPFM112", "TAXREFER", 3, "TAXTYPE", 1)
         Insert("CBGPFM112", "TAXREFER", 2, "TAXTYPE", 2)
         Insert("CBGPFM113", "TAXTYPE", 1, "TAXDESCR", "State tax")
         Insert("CBGPFM113", "TAXTYPE", 2, "TAXDESCR", "City tax")
-        ' Two charges billed on 2026/11/01 and one pending for the next bill.
+        ' Two charges billed on 2026/11/01 and two pending for the next bill.
         Insert("CMRPFLM065", "ACCTNMBR", Master, "BILLDATE", 20261101, "WORKDATE", 20261015, "OTHEDESC", "Jack install",
                "OTHRAMNT", 40, "OCCTAX1", 40, "OCTAXIND1", "Y", "OCCTAX2", 40, "OCTAXIND2", "Y")
         Insert("CMRPFLM065", "ACCTNMBR", Master, "BILLDATE", 20261101, "WORKDATE", 20261020, "OTHEDESC", "Service call",
                "OTHRAMNT", 10, "OCCTAX1", 10, "OCTAXIND1", "Y")
         Insert("CMRPFLM065", "ACCTNMBR", Master, "BILLDATE", 0, "WORKDATE", 20261201, "OTHEDESC", "Move line",
                "OTHRAMNT", 20)
+        Insert("CMRPFLM065", "ACCTNMBR", Master, "BILLDATE", 0, "WORKDATE", 20261203, "OTHEDESC", "Call waiting",
+               "OTHRAMNT", 5)
         Insert("CMRPFLM065", "ACCTNMBR", BillOn, "BILLDATE", 0, "WORKDATE", 20261202, "OTHEDESC", "Farm drop", "OTHRAMNT", 30)
         Insert("SOMPFLM070", "ACCTNMBR", Master, "CONTRACT", "RT1", "USECCODE", "1FR", "USECQUAN", 1)
         Insert("SOMPFLM070", "ACCTNMBR", BillOn, "CONTRACT", "RT1", "USECCODE", "FRM", "USECQUAN", 2)
@@ -86,7 +89,7 @@ Public Module Accounts
         Insert("CTLPFLM000", "LINESTAT", "R1", "LINESTAT1", "Regular")
         Insert("CTLPFLM001", "CREDCLAS", "A1", "CREDCLAS1", "Good credit")
         Insert("CTLPFLM003", "BNSCODE", "B01", "BNSCODE1", "Business")
-        Insert("SOMPFM09", "OCC_TYPE", "HDR", "GL_ACCOUNT", "", "NOMEN", "Header")
         Insert("SOMPFM09", "OCC_TYPE", "JKI", "GL_ACCOUNT", "4100", "NOMEN", "Jack install")
+        Insert("SOMPFM09", "OCC_TYPE", "HDR", "GL_ACCOUNT", "", "NOMEN", "Header")
     End Sub
 End Module

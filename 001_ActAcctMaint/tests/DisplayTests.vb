@@ -21,7 +21,7 @@ Public Class DisplayTests
                         ' Customer master, billing address and tax descriptions.
                         Assert.Equal("Oak Ave", main.CustStNm.Text)
                         Assert.Equal("Main St", main.ServStNm.Text)
-                        Assert.Equal({"State tax", "City tax"}, {main.TaxDesc1.Text, main.TaxDesc2.Text})
+                        Assert.Equal({"State tax", "State tax", "City tax"}, {main.TaxDesc1.Text, main.TaxDesc2.Text, main.TaxDesc3.Text})
                         ' General information and deposit.
                         Assert.Equal("03/01/2010", main.OrigSvcDate.Text)
                         Assert.Equal("01/15/2020", main.DepRecDate.Text)
@@ -39,11 +39,12 @@ Public Class DisplayTests
                         Assert.Equal({" ", "Bill", "CutOff", " "}, SearchTests.Column(main.PayHistDGV, 0))
                         Assert.Equal({"2026/11/05", "2026/11/01", "2026/10/25", "2026/10/10"}, SearchTests.Column(main.PayHistDGV, 4))
                         Assert.Equal("9:30 AM", main.PayHistDGV.Rows(3).Cells(5).Value)
+                        Assert.Equal(0, CDbl(main.PayHistDGV.Rows(1).Cells(3).Value))
                         Assert.Equal("Payment", main.PayHistDGV.Rows(3).Cells(1).Value)
                         ' OC&C history with its taxes (6% and 2.5%) and subtotal rows.
                         Dim occ = main.OCCHistDGV.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value).Trim() & "=" & CDbl(r.Cells(4).Value)).ToArray()
                         Assert.Equal({"Jack install=43.4", "Service call=10.6", "Total Billed on :=54",
-                                      "Pending OC&C Billing on the next bill ***=0", "Move line=20", "Total Pending OC&C Billing as of :=20"}, occ)
+                                      "Pending OC&C Billing on the next bill ***=0", "Move line=20", "Call waiting=5", "Total Pending OC&C Billing as of :=25"}, occ)
                         ' Employment, current services with the bill-on account, remarks, EBPP, USECs.
                         Assert.Equal("Acme Mill", main.Employer.Text)
                         Assert.Equal({Master, " "}, SearchTests.Column(main.CustServDGV, 3))
@@ -54,6 +55,17 @@ Public Class DisplayTests
                         Assert.Equal("1FR", SearchTests.Column(main.MUsecDGV, 0).Single().Trim())
                         Assert.Equal({"One party line"}, SearchTests.Column(main.MUsecDGV, 2))
                         Assert.Empty(ui.Messages)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EachBillOnAccountListsItsOwnBillOnAccounts()
+        Accounts.Load()
+        Insert("SOMPFLM021", "ACCOUNT_NUMBER", Master, "BLONNMBR", "10000004")
+        Insert("SOMPFLM021", "ACCOUNT_NUMBER", "10000004", "BLONNMBR", "10000005")
+        RunSignedOn(Sub(main, ui)
+                        SearchTests.Search(main, main.AcctNmbr, Master)
+                        Assert.Equal({" ", BillOn, "10000004", " ", "10000005"}, SearchTests.Column(main.CustServDGV, 4))
                     End Sub)
     End Sub
 
@@ -88,7 +100,7 @@ Public Class DisplayTests
                                 Assert.Equal(panels.Select(Function(p, j) j = i), panels.Select(Function(p) p.Visible))
                             Next
                         Next
-                        ' The first record of SOMPFM09 is passed over, as are records with no G/L account.
+                        ' Records with no G/L account are passed over.
                         Assert.Equal({"JKI"}, SearchTests.Column(main.OCCDescDGV, 0))
                     End Sub)
     End Sub
