@@ -69,8 +69,11 @@ Module ConvertDateTime
             Filess = CurTime.Substring(6, 2)
             DayNight = CurTime.Substring(9, 2)
 
+            ' 12 AM, the hour after midnight, becomes 00.
             If DayNight = "PM" And Not Filehh = 12 Then
                 Filehh = Filehh + 12
+            ElseIf DayNight = "AM" And Filehh = 12 Then
+                Filehh = "00"
             End If
         End If
 

@@ -154,7 +154,9 @@ Partial Public Class Form1
         TelNbrNPA = Nothing
         TelNbrNXX = Nothing
 
-        ' With the indicator back at 0, the next SetCAMInfoPnlDisplay call shows the panel.
+        ' With the panel hidden and the indicator back at 0, the next SetCAMInfoPnlDisplay call
+        ' shows the panel.
+        CAMInfoPnl.Visible = False
         CAMInfoPnlIndc = 0
         ClearAllDGV()
         ClearAcctArray()
@@ -300,7 +302,7 @@ Partial Public Class Form1
         Dim sFilePath As String
         ' The file name carries the current time down to the second, so exports made in different
         ' seconds do not share a name.
-        sFilePath = "c:\File_Exported_" & Format(Now(), "MM-dd-yyyy_hh-mm-ss") & ".xls"
+        sFilePath = "c:\File_Exported_" & Format(Now(), "MM-dd-yyyy_HH-mm-ss") & ".xls"
         Dim IsFileOpen As Boolean
         IsFileOpen = False
         Try

@@ -7,9 +7,12 @@ Module WriteRecord
         Dim WrtRec As New OdbcCommand
         WrtRec = (New OdbcCommand(QryStr, OdbConn))
         ' A failure throws here, so "Good Write" is returned only on success.
-        WrtRec.ExecuteNonQuery()
-        OdbConn.Close()
-        OdbConn.Dispose()
+        Try
+            WrtRec.ExecuteNonQuery()
+        Finally
+            OdbConn.Close()
+            OdbConn.Dispose()
+        End Try
         Return "Good Write"
     End Function
 End Module
