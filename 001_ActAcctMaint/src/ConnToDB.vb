@@ -51,9 +51,10 @@ Module ConnToDB
                 conn.Close()
                 Return conn
             Else
-                ' Any other error is shown as raw text and then reaches the reset below, so
-                ' badpass ends as 0.
+                ' Any other error is shown as raw text, and badpass 1 asks for the sign-on again.
                 MessageBox.Show(ex.Message)
+                Signon.badpass = 1
+                Return conn
             End If
 
         End Try

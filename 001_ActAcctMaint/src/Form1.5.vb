@@ -46,6 +46,7 @@ Partial Public Class Form1
         Signon.AS400 = AS400Name
         Signon.Libl = AS400Lib
         SignonScreen()
+        If Signon.badpass = 2 Then Exit Sub
         CustServDGV.Visible = False
         CustlookupDGV.Visible = False
         ClearAllData()
@@ -94,7 +95,7 @@ Partial Public Class Form1
             SmtpAuthIndc = DefaultsList(0).ChildNodes.Item(6).InnerText.Trim()
             SmtpMailSrv = DefaultsList(0).ChildNodes.Item(7).InnerText.Trim()
             XMLUserIdEMail = DefaultsList(0).ChildNodes.Item(8).InnerText.Trim()
-            XMLPasswdEmail = DefaultsList(0).ChildNodes.Item(9).InnerText.Trim()
+            XMLPasswdEmail = UserPrefs.UnprotectPasswd(DefaultsList(0).ChildNodes.Item(9).InnerText.Trim())
             AutoUpdateChk = DefaultsList(0).ChildNodes.Item(10).InnerText.Trim()
             Future1 = DefaultsList(0).ChildNodes.Item(11).InnerText.Trim()
             Future2 = DefaultsList(0).ChildNodes.Item(12).InnerText.Trim()
@@ -157,6 +158,7 @@ Partial Public Class Form1
         'is any hardcoded statuses (such as 'A' below.) and
         'any BadNbr assignments.
         Var4 = "A"
+        TelNbrNPA = Nothing
         BadNbrSw.Visible = False
         BadNbrSw1.Visible = False
         QryStr = "Select * from SOMPFL0810 " & _
@@ -171,8 +173,7 @@ Partial Public Class Form1
         odbcReader = OdbcCmd.ExecuteReader()
         If odbcReader.Read() Then
             ' Only the first matching row with status A is used. Exit While ends the loop once the
-            ' number is shown. With no row, TelNbrNPA and TelNbrNXX keep whatever values they had
-            ' before.
+            ' number is shown. With no row, TelNbrNPA stays Nothing.
             While Var1 = odbcReader("ACCOUNT_NUMBER")
                 If odbcReader("PSTATUS") = "A" Then
                     TelNbrNPA = odbcReader("NPA")
@@ -225,8 +226,11 @@ Partial Public Class Form1
         '..................................
         Var4 = "A"
         Var5 = CustName.Text.TrimEnd.ToString
-        ' CustName must hold at least one character, or Substring(0, 1) throws. Only the first
-        ' letter is upper-cased.
+        If Var5 = "" Then
+            MsgBox("Customer Name entered is not valid. Please re-enter the name")
+            Exit Sub
+        End If
+        ' Only the first letter is upper-cased.
         Var5 = Var5.Substring(0, 1).ToUpper & Var5.Substring(1, Var5.Length - 1)
         ' Upper bound of the name range, e.g. Smi searches from Smi through Smiz.
         Var6 = Var5 & "z"
@@ -263,10 +267,10 @@ Partial Public Class Form1
             ' change the query.
             Var6 = odbcReader("DIRCNAME")
             Var8 = odbcReader("ACCOUNT_NUMBER")
-            OdbcCmd1.Parameters.Add(New OdbcParameter("ACCOUNT_NUMBER", Var8))
             ' The range test is done by the database collation, so each name is rechecked for the
             ' exact prefix here.
             If Var6.StartsWith(Var5) Then
+                OdbcCmd1.Parameters.Add(New OdbcParameter("ACCOUNT_NUMBER", Var8))
                 odbcReader1 = OdbcCmd1.ExecuteReader(CommandBehavior.SingleRow)
                 If odbcReader1.Read Then
                     ' A blank marks a row found in SOMLFLM021. The centred Y marks a row with none

@@ -159,7 +159,7 @@ Public Class UserPrefs
             .WriteString(CAMSmtpUserId)
             .WriteEndElement()
             .WriteStartElement("SmtpPw")
-            .WriteString(CAMSmtpPasswd)
+            .WriteString(ProtectPasswd(CAMSmtpPasswd))
             .WriteEndElement()
             .WriteStartElement("AutoUpdateChk")
             .WriteString("Y")
@@ -241,7 +241,7 @@ Public Class UserPrefs
                 xmlParm7 = nodeList(s).ChildNodes.Item(6).InnerText.Trim
                 xmlParm8 = nodeList(s).ChildNodes.Item(7).InnerText.Trim
                 xmlParm9 = nodeList(s).ChildNodes.Item(8).InnerText.Trim
-                xmlParm10 = nodeList(s).ChildNodes.Item(9).InnerText.Trim
+                xmlParm10 = UnprotectPasswd(nodeList(s).ChildNodes.Item(9).InnerText.Trim)
                 xmlParm11 = nodeList(s).ChildNodes.Item(10).InnerText.Trim
                 xmlParm12 = nodeList(s).ChildNodes.Item(11).InnerText.Trim
                 xmlParm13 = nodeList(s).ChildNodes.Item(12).InnerText.Trim
@@ -352,12 +352,29 @@ Public Class UserPrefs
             UpdateXMLData(parmValue, parm2)
         End If
         If SmtpPasswd.Text <> xmlParm10 Then
-            parmValue = CAMSmtpPasswd
+            parmValue = ProtectPasswd(CAMSmtpPasswd)
             parm2 = 9
             UpdateXMLData(parmValue, parm2)
         End If
         Me.Close()
     End Sub
+    ''' <summary>
+    ''' The mail server password is kept in Company-Parms.xml encrypted for the signed-on user
+    ''' (DPAPI), in base64.
+    ''' </summary>
+    Public Shared Function ProtectPasswd(ByVal Passwd As String) As String
+        Return Convert.ToBase64String(System.Security.Cryptography.ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(Passwd), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
+    End Function
+    ''' <summary>
+    ''' A stored value not in that form, as "N/A" or a file written before, is read as it stands.
+    ''' </summary>
+    Public Shared Function UnprotectPasswd(ByVal Stored As String) As String
+        Try
+            Return System.Text.Encoding.UTF8.GetString(System.Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(Stored), Nothing, System.Security.Cryptography.DataProtectionScope.CurrentUser))
+        Catch ex As Exception
+            Return Stored
+        End Try
+    End Function
     Public Sub GetChangedParms()
         CAMAS400Name = AS400Name.Text
         CAMAS400IP = AS400IP.Text

@@ -50,6 +50,10 @@ Public Class SearchTests
                         Search(main, main.AcctNmbr, BillOn)
                         Assert.Equal(Master, main.AcctNmbr.Text)
                         Assert.Equal("Smith John", main.CustName.Text)
+                        ' The next account, searched from the same box, has no telephone number.
+                        Search(main, main.AcctNmbr, Other)
+                        Assert.Equal("Smithers Ann", main.CustName.Text)
+                        Assert.Equal("(000)-000-0000", main.TelNbr.Text)
                         Assert.Empty(ui.Messages)
                     End Sub)
     End Sub
@@ -84,6 +88,8 @@ Public Class SearchTests
                         Search(main, main.CustName, "Zz")
                         Assert.Equal({"No Matches Found ......"}, Column(grid, 0))
                         Assert.Empty(ui.Messages)
+                        Search(main, main.CustName, "  ")
+                        Assert.Equal({"Customer Name entered is not valid. Please re-enter the name"}, ui.Messages)
                     End Sub)
     End Sub
 End Class

@@ -27,10 +27,13 @@ Public Class StartTests
                                                prefs.AS400Lib.Text = "CAMLIB"
                                                prefs.CompEmailEntry.Text = "cs@example.com"
                                                prefs.CompEmailVal.Text = "cs@example.com"
+                                               prefs.SmtpAuth.Checked = True
+                                               prefs.SmtpPasswd.Text = "mailpw"
                                                prefs.SavePrefs.PerformClick()
                                            End Sub)
                     Dim main As Form1 = Start(ui)
                     Assert.Equal("S1", Parm(0))
+                    Assert.DoesNotContain("mailpw", File.ReadAllText("Company-Parms.xml"))
                     Assert.Equal("Y", Parm(10))
                     Assert.Equal("S1", main.AS400NameLbl.Text)
                     Assert.Contains("No update service could be reached at http://updates.example", ui.MessagesText())
@@ -90,14 +93,17 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub SignOnWithAWrongPasswordShowsTheDriversMessage()
+    Public Sub SignOnWithAWrongPasswordShowsTheDriversMessageAndAsksAgain()
         Run(Sub()
                 Using ui As New Dialogs
                     WriteParms()
                     ui.Answer("Signon", Sub(f) LogOn(f, User, "wrong"))
+                    ui.Answer("Signon", Sub(f) LogOn(f, User, Password))
                     Dim main As New Form1
                     main.Show()
-                    Assert.Contains("password authentication failed for user ""CAMUSER""", ui.Messages(0))
+                    Assert.Contains("password authentication failed for user ""CAMUSER""", ui.Messages.Single())
+                    Assert.Equal(Password, Signon.AS400Pwd)
+                    Assert.True(main.Visible)
                     main.Close()
                 End Using
             End Sub)
@@ -111,15 +117,18 @@ Public Class StartTests
                                                    Assert.True(prefs.UpdateXML.Visible)
                                                    prefs.CompName.Text = "Valley Telephone"
                                                    prefs.CompEmailVal.Text = prefs.CompEmailEntry.Text
+                                                   prefs.SmtpPasswd.Text = "mailpw"
                                                    prefs.UpdateXML.PerformClick()
                                                End Sub)
                         main.ChangeToolStripMenuItem.PerformClick()
                         Assert.Equal("Valley Telephone", Parm(3))
                         Assert.Equal("S1", Parm(0))
+                        Assert.NotEqual("mailpw", Parm(9))
                         Dim before As String = File.ReadAllText("Company-Parms.xml")
                         ui.Answer("UserPrefs", Sub(f)
                                                    Dim prefs As UserPrefs = CType(f, UserPrefs)
                                                    Assert.Equal("Valley Telephone", prefs.CompName.Text)
+                                                   Assert.Equal("mailpw", prefs.SmtpPasswd.Text)
                                                    Assert.True(prefs.CompName.ReadOnly)
                                                    Assert.False(prefs.SavePrefs.Visible Or prefs.UpdateXML.Visible)
                                                    prefs.ExitView.PerformClick()
