@@ -52,7 +52,6 @@ Partial Public Class Form1
         QryStr = Nothing
 
         Dim MyConn As OdbcConnection = ConnToDB.GetDbConnection()
-        Var8 = AcctArray(1, 1)
         QryStr = "Select * from SOMPFLM021 where ACCOUNT_NUMBER = ? AND ACCTSTAT = '" & Var2 & "'"
         Dim MyCommand As OdbcCommand = New OdbcCommand(QryStr, MyConn)
         Dim MyReader As OdbcDataReader
