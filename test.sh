@@ -4,7 +4,7 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 dlls=()
-for project in 001_ActAcctMaint/tests/ActAcctMaint.Tests.vbproj 002_part/tests/UpdateLauncher.Tests.csproj; do
+for project in ActAcctMaint/tests/ActAcctMaint.Tests.vbproj UpdateLauncher/tests/UpdateLauncher.Tests.csproj; do
   dotnet build -nologo -v q "$project" >&2
   dlls+=("$(dirname "$project")/bin/Debug/net48/$(basename "${project%.*}").dll")
 done

@@ -2,7 +2,7 @@
 # Stand-in for the AS/400 (a server that can't be had here): starts PostgreSQL on this machine,
 # registers Debian's PostgreSQL ODBC driver under the driver name the program asks for,
 # "iSeries Access ODBC Driver", creates the sign-on user and loads the files' schema from
-# 001_ActAcctMaint/db into the database cam. The program reaches it with PGHOST=localhost and
+# ActAcctMaint/db into the database cam. The program reaches it with PGHOST=localhost and
 # PGDATABASE=cam; the connection string's own keys (system, dbq, ...) are ignored by the driver.
 set -euo pipefail
 here=$(cd "$(dirname "$0")" && pwd)
@@ -22,11 +22,11 @@ SELECT 'CREATE ROLE "$user" LOGIN' WHERE NOT EXISTS (SELECT FROM pg_roles WHERE 
 ALTER ROLE "$user" PASSWORD '$password';
 SQL
 # The schema is (re)loaded into a new database when it differs from the one loaded last.
-schema=$(cat "$here"/../001_ActAcctMaint/db/*.sql | sha1sum | cut -c1-40)
+schema=$(cat "$here"/../ActAcctMaint/db/*.sql | sha1sum | cut -c1-40)
 loaded=$(su postgres -c "psql -Atc \"SELECT shobj_description(oid, 'pg_database') FROM pg_database WHERE datname = 'cam'\"")
 if [ "$loaded" != "$schema" ]; then
   su postgres -c "dropdb --if-exists cam && createdb -O \"$user\" cam"
-  for f in "$here"/../001_ActAcctMaint/db/*.sql; do
+  for f in "$here"/../ActAcctMaint/db/*.sql; do
     PGPASSWORD=$password psql -q -v ON_ERROR_STOP=1 -h localhost -U "$user" -d cam -f "$f"
   done
   su postgres -c "psql -qc \"COMMENT ON DATABASE cam IS '$schema'\""
