@@ -6,9 +6,9 @@ Public Class ConnDBDtails
     Public connMachine As String = Signon.AS400
     Public LibraryList As String = Signon.Libl
 
-    Public connDbName As String = "Driver={iSeries Access ODBC Driver};"
+    Public connDriver As String = "Driver={iSeries Access ODBC Driver};"
 
-    Public connDBType As String = "system=" & Signon.AS400 & _
+    Public connAttributes As String = "system=" & Signon.AS400 & _
     ";uid=" & Signon.AS400UsrId & _
     ";pwd=" & Signon.AS400Pwd & _
     ";dbq=" & Signon.Libl & _

@@ -16,10 +16,7 @@ Module ConnToDB
 
         myDBConn = New ConnDBDtails
 
-        Dim dbase As String = myDBConn.connDbName
-        Dim dbtype As String = myDBConn.connDBType
-        Dim connStr As String = Nothing
-        connStr = dbase & dbtype
+        Dim connStr As String = myDBConn.connDriver & myDBConn.connAttributes
         Dim conn As OdbcConnection = New OdbcConnection(connStr)
 
         Try

@@ -342,9 +342,8 @@ Partial Public Class Form1
 
     Sub WriteNewRemarks()
 
-        ' The date is converted once before the loop, so all lines of one remark share one
-        ' REPDATE.
-        CurDbDate1 = CurDbDate.ToString()
+        ' The date is taken once before the loop, so all lines of one remark share one REPDATE.
+        CurDbDate1 = CurDbDate
         NextRmkSeq = LastRmkNbr
         OrderNmbr = Nothing
         NewRmkType = AddRemarks.RemarksType

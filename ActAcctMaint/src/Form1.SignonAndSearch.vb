@@ -225,7 +225,7 @@ Partial Public Class Form1
 
         '..................................
         Var4 = "A"
-        Var5 = CustName.Text.TrimEnd.ToString
+        Var5 = CustName.Text.TrimEnd
         If Var5 = "" Then
             MsgBox("Customer Name entered is not valid. Please re-enter the name")
             Exit Sub

@@ -600,10 +600,8 @@ Partial Public Class Form1
     Dim TotDue As Double
     Dim CurDue As Double
     Dim NetDue As Double
-#End Region
-#Region "form variables"
     ''' <summary>
-    ''' Shared like the fields in the first region, so this account number outlives the form
+    ''' Shared like the fields at the top of this region, so this account number outlives the form
     ''' instance and other forms can read it as Form1.RmkAcctNbr. LastRmkNbr and NextRmkSeq below
     ''' belong to each instance and start at 0 for every new Form1.
     ''' </summary>

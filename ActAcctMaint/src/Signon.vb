@@ -25,9 +25,7 @@ Public Class Signon
       Exit Sub
     End If
 
-    Dim Conn As System.Data.Odbc.OdbcConnection
-
-    Conn = ActAcctMaint.ConnToDB.GetDbConnection()
+    ActAcctMaint.ConnToDB.GetDbConnection()
 
     Me.Close()
   End Sub

@@ -1,11 +1,9 @@
 Imports System.Data.Odbc
 
 Module WriteRecord
-    Private QryStr As String
     Function WriteRec(ByVal QryStr)
         Dim OdbConn As OdbcConnection = GetDbConnection()
-        Dim WrtRec As New OdbcCommand
-        WrtRec = (New OdbcCommand(QryStr, OdbConn))
+        Dim WrtRec As New OdbcCommand(QryStr, OdbConn)
         ' A failure throws here, so "Good Write" is returned only on success.
         Try
             WrtRec.ExecuteNonQuery()
